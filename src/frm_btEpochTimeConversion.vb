@@ -53,7 +53,7 @@ Public Class frm_btEpochTimeConversion
             Do Until boolSucccess
                 Try
                     ' This result only tests the number; sValue is rebuilt below from TextBox1.
-                    sValue = DateAdd("s", sValue, "01.01.1970 00:00:00")
+                    sValue = DateAdd("s", CDbl(sValue), "01.01.1970 00:00:00")
                     sMilliSeconds &= "000"
                     sMilliSeconds = Strings.Left(sMilliSeconds, 3) 'Only 3 digits for milliseconds!!!
                     ' sMilliSeconds always holds three characters here, so three characters are

@@ -15,6 +15,17 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub LoadConvertsTheCurrentDate()
+        Using frm = ShownForm()
+            Assert.True(frm.RadioButton1.Checked)
+            Assert.StartsWith("Use date format: ", frm.Label4.Text)
+            Dim lNow As Long = DateDiff("s", "01.01.1970 00:00:00", Now)
+            Dim lShown As Long = CLng(frm.txtTimeInSeconds.Text.Replace("The epoch value is: ", "").Replace(" [seconds]", ""))
+            Assert.InRange(lShown, lNow - 60, lNow)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HumanDateToTimestamp()
         Using frm = ShownForm()
             frm.DateTimePicker1.Value = New Date(2023, 11, 14, 22, 13, 20)

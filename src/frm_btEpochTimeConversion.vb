@@ -54,11 +54,10 @@ Public Class frm_btEpochTimeConversion
                 Try
                     ' This result only tests the number; sValue is rebuilt below from TextBox1.
                     sValue = DateAdd("s", CDbl(sValue), "01.01.1970 00:00:00")
+                    ' Cut as many characters as moved into sMilliSeconds, before it is padded.
+                    sValue = Strings.Left(TextBox1.Text.Trim, TextBox1.Text.Trim.Length - sMilliSeconds.Length)
                     sMilliSeconds &= "000"
                     sMilliSeconds = Strings.Left(sMilliSeconds, 3) 'Only 3 digits for milliseconds!!!
-                    ' sMilliSeconds always holds three characters here, so three characters are
-                    ' cut from the trimmed input.
-                    sValue = Strings.Left(TextBox1.Text.Trim, TextBox1.Text.Trim.Length - sMilliSeconds.Length)
                     boolSucccess = True
                 Catch ex As Exception
                     sMilliSeconds = Strings.Right(sValue, 1) & sMilliSeconds

@@ -36,14 +36,16 @@ Public Class FormTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub TimestampInMillisecondsToHumanDate()
+    <Theory>
+    <InlineData("1700000000007", "007")>
+    <InlineData("1700000000", "000")>
+    Public Sub TimestampToHumanDate(ByVal sTimestamp As String, ByVal sMilliSeconds As String)
         Using frm = ShownForm()
             frm.RadioButton2.Checked = True
-            frm.TextBox1.Text = "1700000000007"
+            frm.TextBox1.Text = sTimestamp
             frm.Button1.PerformClick()
             Assert.Equal("The date value is: 14.11.2023 22:13:20 [seconds]", frm.txtTimeInSeconds.Text)
-            Assert.Equal("The date value is: 14.11.2023 22:13:20.007 [milliseconds]", frm.txtTimeInMilliSeconds.Text)
+            Assert.Equal("The date value is: 14.11.2023 22:13:20." & sMilliSeconds & " [milliseconds]", frm.txtTimeInMilliSeconds.Text)
         End Using
     End Sub
 

@@ -1,5 +1,3 @@
-Imports btEpochTimeConversion
-
 <Collection("Forms")>
 Public Class FormTests
 

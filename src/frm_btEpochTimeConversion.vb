@@ -48,8 +48,8 @@ Public Class frm_btEpochTimeConversion
             Dim boolSucccess As Boolean = False
             Dim sValue As String = TextBox1.Text.Trim
             ' Trailing digits move one at a time from sValue to the front of sMilliSeconds until
-            ' DateAdd accepts the rest as seconds. If sValue runs empty, the Catch throws out of
-            ' the handler.
+            ' DateAdd accepts the rest as seconds. If sValue runs empty, the input is no number
+            ' and the Catch says so.
             Do Until boolSucccess
                 Try
                     ' This result only tests the number; sValue is rebuilt below from TextBox1.
@@ -60,6 +60,13 @@ Public Class frm_btEpochTimeConversion
                     sMilliSeconds = Strings.Left(sMilliSeconds, 3) 'Only 3 digits for milliseconds!!!
                     boolSucccess = True
                 Catch ex As Exception
+                    If sValue.Length = 0 Then
+                        txtTimeInSeconds.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
+                        txtTimeInSeconds.ForeColor = Color.Red
+                        txtTimeInSeconds.Text = "Not a valid epoch value: " & TextBox1.Text.Trim
+                        txtTimeInMilliSeconds.Text = String.Empty
+                        Exit Sub
+                    End If
                     sMilliSeconds = Strings.Right(sValue, 1) & sMilliSeconds
                     sValue = Strings.Left(sValue, sValue.Length - 1)
                     boolSucccess = False

@@ -48,6 +48,17 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub TimestampToHumanDateSaysWhenTheInputIsNoNumber()
+        Using frm = ShownForm()
+            frm.RadioButton2.Checked = True
+            frm.TextBox1.Text = "abc"
+            frm.Button1.PerformClick()
+            Assert.Equal("Not a valid epoch value: abc", frm.txtTimeInSeconds.Text)
+            Assert.Equal("", frm.txtTimeInMilliSeconds.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SwitchingModeSwapsTheInput()
         Using frm = ShownForm()
             frm.RadioButton2.Checked = True

@@ -35,26 +35,16 @@ Public Class FormTests
     End Sub
 
     <Theory>
-    <InlineData("1700000000007", "007")>
-    <InlineData("1700000000", "000")>
-    Public Sub TimestampToHumanDate(ByVal sTimestamp As String, ByVal sMilliSeconds As String)
+    <InlineData("1700000000007", "The date value is: 14.11.2023 22:13:20 [seconds]", "The date value is: 14.11.2023 22:13:20.007 [milliseconds]")>
+    <InlineData("1700000000", "The date value is: 14.11.2023 22:13:20 [seconds]", "The date value is: 14.11.2023 22:13:20.000 [milliseconds]")>
+    <InlineData("abc", "Not a valid epoch value: abc", "")>
+    Public Sub TimestampToHumanDate(ByVal sTimestamp As String, ByVal sSeconds As String, ByVal sMilliSeconds As String)
         Using frm = ShownForm()
             frm.RadioButton2.Checked = True
             frm.TextBox1.Text = sTimestamp
             frm.Button1.PerformClick()
-            Assert.Equal("The date value is: 14.11.2023 22:13:20 [seconds]", frm.txtTimeInSeconds.Text)
-            Assert.Equal("The date value is: 14.11.2023 22:13:20." & sMilliSeconds & " [milliseconds]", frm.txtTimeInMilliSeconds.Text)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub TimestampToHumanDateSaysWhenTheInputIsNoNumber()
-        Using frm = ShownForm()
-            frm.RadioButton2.Checked = True
-            frm.TextBox1.Text = "abc"
-            frm.Button1.PerformClick()
-            Assert.Equal("Not a valid epoch value: abc", frm.txtTimeInSeconds.Text)
-            Assert.Equal("", frm.txtTimeInMilliSeconds.Text)
+            Assert.Equal(sSeconds, frm.txtTimeInSeconds.Text)
+            Assert.Equal(sMilliSeconds, frm.txtTimeInMilliSeconds.Text)
         End Using
     End Sub
 

@@ -45,12 +45,12 @@ Public Class frm_btEpochTimeConversion
             ' 1700000000007.
             txtTimeInMilliSeconds.Text = "The epoch value is: " & objNow.ToUnix(DateTimePicker1.Text) & sMilliSeconds & " [milliseconds]"
         Else
-            Dim boolSucccess As Boolean = False
+            Dim boolSuccess As Boolean = False
             Dim sValue As String = TextBox1.Text.Trim
             ' Trailing digits move one at a time from sValue to the front of sMilliSeconds until
             ' DateAdd accepts the rest as seconds. If sValue runs empty, the input is no number
             ' and the Catch says so.
-            Do Until boolSucccess
+            Do Until boolSuccess
                 Try
                     ' This result only tests the number; sValue is rebuilt below from TextBox1.
                     sValue = DateAdd("s", CDbl(sValue), "01.01.1970 00:00:00")
@@ -58,7 +58,7 @@ Public Class frm_btEpochTimeConversion
                     sValue = Strings.Left(TextBox1.Text.Trim, TextBox1.Text.Trim.Length - sMilliSeconds.Length)
                     sMilliSeconds &= "000"
                     sMilliSeconds = Strings.Left(sMilliSeconds, 3) 'Only 3 digits for milliseconds!!!
-                    boolSucccess = True
+                    boolSuccess = True
                 Catch ex As Exception
                     If sValue.Length = 0 Then
                         txtTimeInSeconds.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
@@ -69,7 +69,7 @@ Public Class frm_btEpochTimeConversion
                     End If
                     sMilliSeconds = Strings.Right(sValue, 1) & sMilliSeconds
                     sValue = Strings.Left(sValue, sValue.Length - 1)
-                    boolSucccess = False
+                    boolSuccess = False
                 End Try
             Loop
             Dim objCurDate As New cls_DateConversion

@@ -36,14 +36,14 @@ Public Class frm_btEpochTimeConversion
         txtTimeInSeconds.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular)
         txtTimeInSeconds.ForeColor = Color.Black
         If RadioButton1.Checked Then
-            Dim objNow As New cls_DateConversion()
+            Dim objDateConversion As New cls_DateConversion()
             ' Pad to three digits, e.g. 7 becomes "0007", then "007".
             sMilliSeconds = "000" & nudMilliSeconds.Value.ToString
             sMilliSeconds = Strings.Right(sMilliSeconds, 3)
-            txtTimeInSeconds.Text = "The epoch value is: " & objNow.ToUnix(DateTimePicker1.Text) & " [seconds]"
+            txtTimeInSeconds.Text = "The epoch value is: " & objDateConversion.ToUnix(DateTimePicker1.Text) & " [seconds]"
             ' Appending three digits turns seconds into milliseconds: 1700000000 & "007" gives
             ' 1700000000007.
-            txtTimeInMilliSeconds.Text = "The epoch value is: " & objNow.ToUnix(DateTimePicker1.Text) & sMilliSeconds & " [milliseconds]"
+            txtTimeInMilliSeconds.Text = "The epoch value is: " & objDateConversion.ToUnix(DateTimePicker1.Text) & sMilliSeconds & " [milliseconds]"
         Else
             Dim boolSuccess As Boolean = False
             Dim sValue As String = TextBox1.Text.Trim
@@ -72,9 +72,9 @@ Public Class frm_btEpochTimeConversion
                     boolSuccess = False
                 End Try
             Loop
-            Dim objCurDate As New cls_DateConversion
-            txtTimeInSeconds.Text = "The date value is: " & objCurDate.FromUnix(sValue, False) & " [seconds]"
-            txtTimeInMilliSeconds.Text = "The date value is: " & objCurDate.FromUnix(sValue, False) & "." & sMilliSeconds & " [milliseconds]"
+            Dim objDateConversion As New cls_DateConversion
+            txtTimeInSeconds.Text = "The date value is: " & objDateConversion.FromUnix(sValue, False) & " [seconds]"
+            txtTimeInMilliSeconds.Text = "The date value is: " & objDateConversion.FromUnix(sValue, False) & "." & sMilliSeconds & " [milliseconds]"
         End If
     End Sub
 
